@@ -1,0 +1,6 @@
+''' <summary>
+''' Has no controls; only size and caption are set in the designer.
+''' </summary>
+Public Class Creator
+
+End Class

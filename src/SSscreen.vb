@@ -1,0 +1,3 @@
+Public NotInheritable Class SSscreen
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Startup
+
+End Class
