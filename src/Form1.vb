@@ -30,6 +30,8 @@ Partial Public Class Form1
     Friend WithEvents SaveFileDialog2 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents HelpMakeWakeBetterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public pd As PersonalData
+    Private checkPrint As Integer
 
     ''' <summary>
     ''' checkPrint must return to 0 before every print or preview, or the output would start
@@ -40,16 +42,13 @@ Partial Public Class Form1
         checkPrint = 0
     End Sub
 
-    ''' <summary>
-    ''' This handler is attached to PrintDocument1.BeginPrint, not PrintDocument2.
-    ''' </summary>
-    Private Sub PrintDocument2_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+    Private Sub PrintDocument2_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument2.BeginPrint
         'initial setup
         checkPrint = 0
     End Sub
 
     'use this to print, MODIFYING THE CONTENT TO PRINT IS FORBIDDEN.
-    Private Sub PrintDocument2_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+    Private Sub PrintDocument2_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
         ' checkPrint carries the position returned by Print from one page to the next. Pages
         ' are requested until it reaches TextLength.
         checkPrint = Richtextboxprintctrl1.Print(checkPrint, Richtextboxprintctrl1.TextLength, e)
@@ -267,7 +266,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PrintFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+    Private Sub PrintFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click, Printbtn.Click
         ' Printing starts only when the dialog returns OK. Cancel leaves the document
         ' untouched.
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -421,7 +420,7 @@ Partial Public Class Form1
         Richtextboxprintctrl1.DeselectAll()
     End Sub
 
-    Private Sub AuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentInfoToolStripMenuItem.Click
         About.Show()
     End Sub
 
