@@ -165,6 +165,9 @@ Partial Class Form1
         Me.Label1.Text = "You are editing a copy of the document."
         Me.Button1.Text = "Back to the document"
         Me.Button2.Text = "Print..."
+        'Mono sizes a ToolStripTextBox to its text, so the search boxes get a width of their own.
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(100, 20)
+        Me.ToolStripTextBox2.TextBox.MinimumSize = New System.Drawing.Size(100, 20)
         Me.btnPrint.Enabled = False
         Me.btnPageSetup.Enabled = False
         Me.btnPrintPreview.Enabled = False
@@ -185,6 +188,7 @@ Partial Class Form1
         Me.Button2.Location = New System.Drawing.Point(406, 3)
         Me.Panel3.Visible = False
         Me.Richtextboxprintctrl1.ReadOnly = True
+        Me.Richtextboxprintctrl1.HideSelection = False
         Me.Richtextboxprintctrl1.BackColor = System.Drawing.Color.DarkGray
         Me.Richtextboxprintctrl1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.SaveFileDialog2.Filter = "Rich Text Format (*.rtf)|*.rtf"

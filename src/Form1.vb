@@ -406,7 +406,7 @@ Partial Public Class Form1
         ToolStripLabel1.Text = Richtextboxprintctrl1.ZoomFactor
     End Sub
 
-    Private Sub RichTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RichTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Richtextboxprintctrl1.TextChanged
 
     End Sub
 
@@ -421,7 +421,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentInfoToolStripMenuItem.Click
-        About.Show()
+        About.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -472,7 +472,89 @@ Partial Public Class Form1
         find.Show()
     End Sub
 
-    Private Sub OpenFromURLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenFromURLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFromURLToolStripMenuItem.Click
         URLopen.Show()
+    End Sub
+
+    Private Sub UnlockEditingAndClipboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnlockEditingAndClipboardToolStripMenuItem.Click
+        ' Modal, so that PWe keeps the password that opening put in its Label2.
+        PWe.ShowDialog()
+    End Sub
+
+    Private Sub EditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditToolStripMenuItem.Click
+        Panel1.Visible = False
+        Panel3.Visible = True
+        Panel4.Visible = True
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Panel3.Visible = False
+        Panel4.Visible = False
+        Panel1.Visible = True
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' PrintDocument2 prints the document as it was opened, not the edited copy.
+        If PrintDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            PrintDocument2.Print()
+        End If
+    End Sub
+
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            RichTextBoxPrintCtrl2.SelectionFont = FontDialog1.Font
+        End If
+    End Sub
+
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            RichTextBoxPrintCtrl2.SelectionColor = ColorDialog1.Color
+        End If
+    End Sub
+
+    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
+        If (RichTextBoxPrintCtrl2.ZoomFactor * 2 < 20) Then
+            RichTextBoxPrintCtrl2.ZoomFactor = RichTextBoxPrintCtrl2.ZoomFactor * 2
+        End If
+        ToolStripLabel3.Text = RichTextBoxPrintCtrl2.ZoomFactor
+    End Sub
+
+    Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click
+        If (RichTextBoxPrintCtrl2.ZoomFactor / 2 > 0.012625) Then
+            RichTextBoxPrintCtrl2.ZoomFactor = RichTextBoxPrintCtrl2.ZoomFactor / 2
+        End If
+        ToolStripLabel3.Text = RichTextBoxPrintCtrl2.ZoomFactor
+    End Sub
+
+    Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton13.Click
+        RichTextBoxPrintCtrl2.ZoomFactor = 1
+        ToolStripLabel3.Text = RichTextBoxPrintCtrl2.ZoomFactor
+    End Sub
+
+    Private Sub ToolStripButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton16.Click
+        Dim intIndex As Integer
+        Dim intEnd As Integer = RichTextBoxPrintCtrl2.Text.LastIndexOf(ToolStripTextBox2.Text)
+
+        While intIndex <= intEnd
+            RichTextBoxPrintCtrl2.Find(ToolStripTextBox2.Text, intIndex, RichTextBoxPrintCtrl2.TextLength, RichTextBoxFinds.None)
+            RichTextBoxPrintCtrl2.SelectionBackColor = Color.YellowGreen
+            intIndex = RichTextBoxPrintCtrl2.Text.IndexOf(ToolStripTextBox2.Text, intIndex) + 1
+        End While
+    End Sub
+
+    Private Sub ToolStripButton17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton17.Click
+        RichTextBoxPrintCtrl2.SelectAll()
+        RichTextBoxPrintCtrl2.SelectionBackColor = Color.Transparent
+        RichTextBoxPrintCtrl2.DeselectAll()
+    End Sub
+
+    Private Sub ToolStripButton26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton26.Click
+        If SaveFileDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            RichTextBoxPrintCtrl2.SaveFile(SaveFileDialog2.FileName)
+        End If
+    End Sub
+
+    Private Sub HelpMakeWakeBetterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMakeWakeBetterToolStripMenuItem.Click
+        MsgBox("Tell the author of Wake what would make it better, and what went wrong when you used it.", MsgBoxStyle.Information, "Help make Wake better")
     End Sub
 End Class

@@ -110,28 +110,15 @@ Public Class ReaderTests
     <Test>
     Public Sub CopyDocumentPutsTheTextOnTheClipboardOnceUnlocked()
         reader.OpenFromPath(NewWrf(2))
-        Dim unlock As PWe = MyProject.Forms.PWe
-        unlock.Show()
-        unlock.TextBox1.Text = "secret"
-        Answer(AddressOf unlock.Button1.PerformClick, AddressOf Close)
+        Unlock(reader, "secret")
         Assert.That(Answer(AddressOf reader.CopyDocumentToClipboardToolStripMenuItem.PerformClick, AddressOf Close), Iz.EqualTo("Copy succesful!"))
         Assert.That(Clipboard.GetText(), Iz.EqualTo("Line 1" & vbLf & "Line 2"))
     End Sub
 
     <Test>
     Public Sub PrintButtonPrintsEveryPageOnceInOrder()
-        Dim pdfs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim before As Integer = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs).Length, 0)
         reader.OpenFromPath(NewWrf(150))
-        Answer(AddressOf reader.Printbtn.PerformClick, Press("OK"))
-        Dim until As Date = Now.AddSeconds(60)
-        While Not (Directory.Exists(pdfs) AndAlso Directory.GetFiles(pdfs).Length > before) AndAlso Now < until
-            Threading.Thread.Sleep(500)
-        End While
-        Threading.Thread.Sleep(2000)
-        Dim pdf As String = Directory.GetFiles(pdfs).OrderBy(Function(p) File.GetLastWriteTime(p)).Last()
-        Dim text As New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Dim printed As String() = Process.Start(text).StandardOutput.ReadToEnd().Split({vbLf, vbFormFeed}, StringSplitOptions.RemoveEmptyEntries)
+        Dim printed As String() = PrintedLines(AddressOf reader.Printbtn.PerformClick)
         Assert.That(printed.Where(Function(l) l.StartsWith("Line ")), Iz.EqualTo(Enumerable.Range(1, 150).Select(Function(i) "Line " & i)))
     End Sub
 
