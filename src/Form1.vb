@@ -109,20 +109,38 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
-        ' Halving from 1 stops at 0.015625, which is 1/64. The next halving, 0.0078125, fails
-        ' this test.
-        If (Richtextboxprintctrl1.ZoomFactor / 2 > 0.012625) Then
-            Richtextboxprintctrl1.ZoomFactor = Richtextboxprintctrl1.ZoomFactor / 2
-        End If
-        ToolStripLabel1.Text = Richtextboxprintctrl1.ZoomFactor
+        ZoomOut(Richtextboxprintctrl1, ToolStripLabel1)
     End Sub
 
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
-        ' Doubling from 1 stops at 16, because 32 is not below 20.
-        If (Richtextboxprintctrl1.ZoomFactor * 2 < 20) Then
-            Richtextboxprintctrl1.ZoomFactor = Richtextboxprintctrl1.ZoomFactor * 2
+        ZoomIn(Richtextboxprintctrl1, ToolStripLabel1)
+    End Sub
+
+    ''' <summary>
+    ''' Zooming and highlighting act alike in the reader and in the editor: each box passes
+    ''' itself and its zoom label (or search text) here.
+    ''' </summary>
+    Private Sub ZoomOut(ByVal box As RichTextBoxPrintCtrl, ByVal label As ToolStripLabel)
+        ' Halving from 1 stops at 0.015625, which is 1/64. The next halving, 0.0078125, fails
+        ' this test.
+        If (box.ZoomFactor / 2 > 0.012625) Then
+            box.ZoomFactor = box.ZoomFactor / 2
         End If
-        ToolStripLabel1.Text = Richtextboxprintctrl1.ZoomFactor
+        label.Text = box.ZoomFactor
+    End Sub
+
+    Private Sub ZoomIn(ByVal box As RichTextBoxPrintCtrl, ByVal label As ToolStripLabel)
+        ' Doubling from 1 stops at 16, because 32 is not below 20.
+        If (box.ZoomFactor * 2 < 20) Then
+            box.ZoomFactor = box.ZoomFactor * 2
+        End If
+        label.Text = box.ZoomFactor
+    End Sub
+
+    Private Sub ZoomToOriginalSize(ByVal box As RichTextBoxPrintCtrl, ByVal label As ToolStripLabel)
+        box.ZoomFactor = 1
+        ' Assigning the Single to Text relies on implicit conversion to a string.
+        label.Text = box.ZoomFactor
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
@@ -284,9 +302,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         ' zoom to original size
-        Richtextboxprintctrl1.ZoomFactor = 1
-        ' Assigning the Single to Text relies on implicit conversion to a string.
-        ToolStripLabel1.Text = Richtextboxprintctrl1.ZoomFactor
+        ZoomToOriginalSize(Richtextboxprintctrl1, ToolStripLabel1)
     End Sub
 
     ''' <summary>
@@ -365,14 +381,18 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
+        Highlight(Richtextboxprintctrl1, ToolStripTextBox1.Text)
+    End Sub
+
+    Private Sub Highlight(ByVal box As RichTextBoxPrintCtrl, ByVal search As String)
         Dim intIndex As Integer
         Dim intStart As Integer
         Dim intEnd As Integer
 
-        intStart = Richtextboxprintctrl1.TextLength
+        intStart = box.TextLength
 
         'loop throug the rich text box looking for all the serach words
-        intEnd = Richtextboxprintctrl1.Text.LastIndexOf(ToolStripTextBox1.Text)
+        intEnd = box.Text.LastIndexOf(search)
 
         ' For example, with text "abab" and search "ab", intEnd is 2. The first pass
         ' highlights 0 and sets intIndex to 1. The second highlights 2 and sets intIndex to 3,
@@ -380,13 +400,13 @@ Partial Public Class Form1
         While intIndex <= intEnd
             ' Find selects the next match at or after intIndex, so the following line colours
             ' only that match.
-            Richtextboxprintctrl1.Find(ToolStripTextBox1.Text, intIndex, intStart, RichTextBoxFinds.None)
+            box.Find(search, intIndex, intStart, RichTextBoxFinds.None)
 
-            Richtextboxprintctrl1.SelectionBackColor = Color.YellowGreen
+            box.SelectionBackColor = Color.YellowGreen
 
             ' The +1 moves past the start of the current match, so the next Find cannot select
             ' it again.
-            intIndex = Richtextboxprintctrl1.Text.IndexOf(ToolStripTextBox1.Text, intIndex) + 1
+            intIndex = box.Text.IndexOf(search, intIndex) + 1
         End While
     End Sub
 
@@ -410,14 +430,18 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click
+        ClearHighlights(Richtextboxprintctrl1)
+    End Sub
+
     ''' <summary>
     ''' Painting the whole text Transparent removes every search highlight at once. DeselectAll
     ''' then drops the temporary full selection.
     ''' </summary>
-    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click
-        Richtextboxprintctrl1.SelectAll()
-        Richtextboxprintctrl1.SelectionBackColor = Color.Transparent
-        Richtextboxprintctrl1.DeselectAll()
+    Private Sub ClearHighlights(ByVal box As RichTextBoxPrintCtrl)
+        box.SelectAll()
+        box.SelectionBackColor = Color.Transparent
+        box.DeselectAll()
     End Sub
 
     Private Sub AuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentInfoToolStripMenuItem.Click
@@ -449,23 +473,16 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ZoomInToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomInToolStripMenuItem.Click
-        If (Richtextboxprintctrl1.ZoomFactor * 2 < 20) Then
-            Richtextboxprintctrl1.ZoomFactor = Richtextboxprintctrl1.ZoomFactor * 2
-        End If
-        ToolStripLabel1.Text = Richtextboxprintctrl1.ZoomFactor
+        ZoomIn(Richtextboxprintctrl1, ToolStripLabel1)
     End Sub
 
     Private Sub ZoomOutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomOutToolStripMenuItem.Click
-        If (Richtextboxprintctrl1.ZoomFactor / 2 > 0.012625) Then
-            Richtextboxprintctrl1.ZoomFactor = Richtextboxprintctrl1.ZoomFactor / 2
-        End If
-        ToolStripLabel1.Text = Richtextboxprintctrl1.ZoomFactor
+        ZoomOut(Richtextboxprintctrl1, ToolStripLabel1)
     End Sub
 
     Private Sub ResetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetToolStripMenuItem.Click
         ' zoom to original size
-        Richtextboxprintctrl1.ZoomFactor = 1
-        ToolStripLabel1.Text = Richtextboxprintctrl1.ZoomFactor
+        ZoomToOriginalSize(Richtextboxprintctrl1, ToolStripLabel1)
     End Sub
 
     Private Sub FindToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindToolStripMenuItem1.Click
@@ -513,39 +530,23 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
-        If (RichTextBoxPrintCtrl2.ZoomFactor * 2 < 20) Then
-            RichTextBoxPrintCtrl2.ZoomFactor = RichTextBoxPrintCtrl2.ZoomFactor * 2
-        End If
-        ToolStripLabel3.Text = RichTextBoxPrintCtrl2.ZoomFactor
+        ZoomIn(RichTextBoxPrintCtrl2, ToolStripLabel3)
     End Sub
 
     Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click
-        If (RichTextBoxPrintCtrl2.ZoomFactor / 2 > 0.012625) Then
-            RichTextBoxPrintCtrl2.ZoomFactor = RichTextBoxPrintCtrl2.ZoomFactor / 2
-        End If
-        ToolStripLabel3.Text = RichTextBoxPrintCtrl2.ZoomFactor
+        ZoomOut(RichTextBoxPrintCtrl2, ToolStripLabel3)
     End Sub
 
     Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton13.Click
-        RichTextBoxPrintCtrl2.ZoomFactor = 1
-        ToolStripLabel3.Text = RichTextBoxPrintCtrl2.ZoomFactor
+        ZoomToOriginalSize(RichTextBoxPrintCtrl2, ToolStripLabel3)
     End Sub
 
     Private Sub ToolStripButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton16.Click
-        Dim intIndex As Integer
-        Dim intEnd As Integer = RichTextBoxPrintCtrl2.Text.LastIndexOf(ToolStripTextBox2.Text)
-
-        While intIndex <= intEnd
-            RichTextBoxPrintCtrl2.Find(ToolStripTextBox2.Text, intIndex, RichTextBoxPrintCtrl2.TextLength, RichTextBoxFinds.None)
-            RichTextBoxPrintCtrl2.SelectionBackColor = Color.YellowGreen
-            intIndex = RichTextBoxPrintCtrl2.Text.IndexOf(ToolStripTextBox2.Text, intIndex) + 1
-        End While
+        Highlight(RichTextBoxPrintCtrl2, ToolStripTextBox2.Text)
     End Sub
 
     Private Sub ToolStripButton17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton17.Click
-        RichTextBoxPrintCtrl2.SelectAll()
-        RichTextBoxPrintCtrl2.SelectionBackColor = Color.Transparent
-        RichTextBoxPrintCtrl2.DeselectAll()
+        ClearHighlights(RichTextBoxPrintCtrl2)
     End Sub
 
     Private Sub ToolStripButton26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton26.Click
