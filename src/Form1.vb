@@ -121,9 +121,9 @@ Partial Public Class Form1
     ''' itself and its zoom label (or search text) here.
     ''' </summary>
     Private Sub ZoomOut(ByVal box As RichTextBoxPrintCtrl, ByVal label As ToolStripLabel)
-        ' Halving from 1 stops at 0.015625, which is 1/64. The next halving, 0.0078125, fails
-        ' this test.
-        If (box.ZoomFactor / 2 > 0.012625) Then
+        ' Halving from 1 stops at 0.03125, which is 1/32: the box takes no factor of 1/64 or
+        ' below.
+        If (box.ZoomFactor / 2 > 0.015625) Then
             box.ZoomFactor = box.ZoomFactor / 2
         End If
         label.Text = box.ZoomFactor
@@ -352,21 +352,22 @@ Partial Public Class Form1
         Panel4.Hide()
 
         Dim file As String             ' Saved file name.
-        ' Dir returns an empty string when C:\reg.txt is missing, so that file marks the first
-        ' run. Saving the box creates it, and from then on registration is skipped.
-        file = Dir("C:\reg.txt")
+        ' Dir returns an empty string when reg.txt is missing from the user's application data
+        ' folder, so that file marks the first run. Saving the box creates it, and from then on
+        ' registration is skipped. Both it and the keys are the user's, so no rights are needed.
+        file = Dir(Path.Combine(Application.UserAppDataPath, "reg.txt"))
         If (Not (file = "")) Then
 
         Else
-            Richtextboxprintctrl1.SaveFile("C:\reg.txt")
+            Richtextboxprintctrl1.SaveFile(Path.Combine(Application.UserAppDataPath, "reg.txt"))
 
-            My.Computer.Registry.ClassesRoot.CreateSubKey(".wrf").SetValue( _
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Classes\.wrf").SetValue( _
             "", "WRF", Microsoft.Win32.RegistryValueKind.String)
             ' The command is written under "wrf" while .wrf points to "WRF". Registry key
             ' names are not case-sensitive, so both refer to the same key. "%l" is quoted so
             ' that a path containing spaces arrives as one argument.
-            My.Computer.Registry.ClassesRoot.CreateSubKey( _
-            "wrf\shell\open\command").SetValue("", Application.ExecutablePath & _
+            My.Computer.Registry.CurrentUser.CreateSubKey( _
+            "Software\Classes\wrf\shell\open\command").SetValue("", Application.ExecutablePath & _
             " ""%l"" ", Microsoft.Win32.RegistryValueKind.String)
         End If
 
@@ -392,7 +393,7 @@ Partial Public Class Form1
         intStart = box.TextLength
 
         'loop throug the rich text box looking for all the serach words
-        intEnd = box.Text.LastIndexOf(search)
+        intEnd = box.Text.LastIndexOf(search, StringComparison.CurrentCultureIgnoreCase)
 
         ' For example, with text "abab" and search "ab", intEnd is 2. The first pass
         ' highlights 0 and sets intIndex to 1. The second highlights 2 and sets intIndex to 3,
@@ -406,7 +407,7 @@ Partial Public Class Form1
 
             ' The +1 moves past the start of the current match, so the next Find cannot select
             ' it again.
-            intIndex = box.Text.IndexOf(search, intIndex) + 1
+            intIndex = box.Text.IndexOf(search, intIndex, StringComparison.CurrentCultureIgnoreCase) + 1
         End While
     End Sub
 
@@ -465,7 +466,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CopyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem1.Click
-        Richtextboxprintctrl1.Cut()
+        Richtextboxprintctrl1.Copy()
     End Sub
 
     Private Sub PasteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem1.Click

@@ -63,6 +63,7 @@ Partial Class PWe
         Me.Label2.Size = New System.Drawing.Size(39, 13)
         Me.Label2.TabIndex = 3
         Me.Label2.Text = "Label2"
+        Me.Label2.Visible = False
         '
         'PWe
         '

@@ -6,13 +6,14 @@ Public Class URLopen
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             If Dir("tmpdownload.wrf") <> "" Then
-                My.Computer.FileSystem.DeleteFile("tmpdownload.wrf", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+                My.Computer.FileSystem.DeleteFile("tmpdownload.wrf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
                 My.Computer.Network.DownloadFile(TextBox1.Text, "tmpdownload.wrf")
             Else
                 My.Computer.Network.DownloadFile(TextBox1.Text, "tmpdownload.wrf")
             End If
             pd = New PersonalData()
             pd = ProjectSerializer.Deserialize("tmpdownload.wrf")
+            Form1.pd = pd
             About.Title.Text = pd.FirstName
             About.author.Text = pd.LastName
             About.year.Text = pd.Apartment

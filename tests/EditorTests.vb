@@ -55,15 +55,17 @@ Public Class EditorTests
     <Test>
     Public Sub UnlockRefusesAWrongPasswordAndTakesTheRightOne()
         Dim unlock As PWe = MyProject.Forms.PWe
-        Dim wrong, right As String, stillLocked As Boolean
+        Dim wrong, right As String, stillLocked, shown As Boolean
         Answer(AddressOf reader.UnlockEditingAndClipboardToolStripMenuItem.PerformClick,
                Sub(f)
+                   shown = f.Controls.OfType(Of Label)().Any(Function(l) l.Visible AndAlso l.Text = "secret")
                    unlock.TextBox1.Text = "wrong"
                    wrong = Answer(AddressOf unlock.Button1.PerformClick, AddressOf Close)
                    stillLocked = unlock.TextBox1.Text = "" AndAlso Not (reader.CopyToolStripMenuItem.Enabled OrElse reader.EditToolStripMenuItem.Enabled)
                    unlock.TextBox1.Text = "secret"
                    right = Answer(AddressOf unlock.Button1.PerformClick, AddressOf Close)
                End Sub)
+        Assert.That(shown, Iz.False)
         Assert.That(wrong, Iz.EqualTo("Invalid password"))
         Assert.That(stillLocked)
         Assert.That(right, Iz.EqualTo("Unlocked!"))
@@ -108,7 +110,7 @@ Public Class EditorTests
         For i As Integer = 1 To 12
             reader.ToolStripButton12.PerformClick()
         Next
-        Assert.That(reader.ToolStripLabel3.Text, Iz.EqualTo("0.015625"))
+        Assert.That(reader.ToolStripLabel3.Text, Iz.EqualTo("0.03125"))
         reader.ToolStripButton13.PerformClick()
         Assert.That(reader.ToolStripLabel3.Text, Iz.EqualTo("1"))
         reader.ToolStripTextBox2.Text = "Line"
@@ -148,6 +150,7 @@ Public Class EditorTests
             MyProject.Forms.URLopen.TextBox1.Text = "http://127.0.0.1:" & port & "/" & lines
             Assert.That(Answer(AddressOf MyProject.Forms.URLopen.Button1.PerformClick, AddressOf Close), Iz.Null)
             Assert.That(reader.Richtextboxprintctrl1.Lines.Length, Iz.EqualTo(lines))
+            Assert.That(reader.pd.richtextbox2, Does.EndWith("Line " & lines & "}"))
         Next
         server.Stop()
         Assert.That(File.Exists("tmpdownload.wrf"))

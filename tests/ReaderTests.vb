@@ -26,17 +26,19 @@ Public Class ReaderTests
     Public Sub StartShowsTheMainWindowAfterRegistering()
         Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
         Dim start As New ProcessStartInfo("mono", """" & GetType(Form1).Assembly.Location & """") With {.WorkingDirectory = folder, .UseShellExecute = False}
+        ' The user's application data folder, where the first start leaves its mark.
+        start.EnvironmentVariables("XDG_CONFIG_HOME") = folder
         Using program As Process = Process.Start(start)
             Dim until As Date = Now.AddSeconds(60)
-            While Not File.Exists(Path.Combine(folder, "C:\reg.txt")) AndAlso Now < until
+            While Directory.GetFiles(folder, "reg.txt", SearchOption.AllDirectories).Length = 0 AndAlso Now < until
                 Threading.Thread.Sleep(200)
             End While
             Threading.Thread.Sleep(2000)
             Assert.That(program.HasExited, Iz.False)
             program.Kill()
         End Using
-        Assert.That(File.Exists(Path.Combine(folder, "C:\reg.txt")))
-        Assert.That(Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(".wrf").GetValue(""), Iz.EqualTo("WRF"))
+        Assert.That(Directory.GetFiles(folder, "reg.txt", SearchOption.AllDirectories), Has.Length.EqualTo(1))
+        Assert.That(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Classes\.wrf").GetValue(""), Iz.EqualTo("WRF"))
     End Sub
 
     <Test>
@@ -85,7 +87,7 @@ Public Class ReaderTests
         For i As Integer = 1 To 12
             reader.ZoomOutToolStripMenuItem.PerformClick()
         Next
-        Assert.That(reader.ToolStripLabel1.Text, Iz.EqualTo("0.015625"))
+        Assert.That(reader.ToolStripLabel1.Text, Iz.EqualTo("0.03125"))
         reader.ToolStripButton3.PerformClick()
         Assert.That(reader.ToolStripLabel1.Text, Iz.EqualTo("1"))
         reader.ZoomInToolStripMenuItem.PerformClick()
@@ -105,11 +107,18 @@ Public Class ReaderTests
         reader.ToolStripButton10.PerformClick()
         Assert.That(reader.Richtextboxprintctrl1.SelectionBackColor, Iz.EqualTo(Color.Transparent))
         Assert.That(reader.Richtextboxprintctrl1.TextLength, Iz.EqualTo(27))
+        reader.ToolStripTextBox1.Text = "LINE"
+        reader.ToolStripButton9.PerformClick()
+        Assert.That(reader.Richtextboxprintctrl1.SelectionBackColor, Iz.EqualTo(Color.YellowGreen))
     End Sub
 
     <Test>
     Public Sub CopyDocumentPutsTheTextOnTheClipboardOnceUnlocked()
         reader.OpenFromPath(NewWrf(2))
+        reader.Richtextboxprintctrl1.Select(7, 6)
+        reader.CopyToolStripMenuItem1.PerformClick()
+        Assert.That(reader.Richtextboxprintctrl1.Text, Iz.EqualTo("Line 1" & vbLf & "Line 2"))
+        Assert.That(Clipboard.GetText(), Iz.EqualTo("Line 2"))
         Unlock(reader, "secret")
         Assert.That(Answer(AddressOf reader.CopyDocumentToClipboardToolStripMenuItem.PerformClick, AddressOf Close), Iz.EqualTo("Copy succesful!"))
         Assert.That(Clipboard.GetText(), Iz.EqualTo("Line 1" & vbLf & "Line 2"))
