@@ -355,11 +355,12 @@ Partial Public Class Form1
         ' Dir returns an empty string when reg.txt is missing from the user's application data
         ' folder, so that file marks the first run. Saving the box creates it, and from then on
         ' registration is skipped. Both it and the keys are the user's, so no rights are needed.
-        file = Dir(Path.Combine(Application.UserAppDataPath, "reg.txt"))
+        Dim mark As String = Path.Combine(Application.UserAppDataPath, "reg.txt")
+        file = Dir(mark)
         If (Not (file = "")) Then
 
         Else
-            Richtextboxprintctrl1.SaveFile(Path.Combine(Application.UserAppDataPath, "reg.txt"))
+            Richtextboxprintctrl1.SaveFile(mark)
 
             My.Computer.Registry.CurrentUser.CreateSubKey("Software\Classes\.wrf").SetValue( _
             "", "WRF", Microsoft.Win32.RegistryValueKind.String)
