@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class About
 
-    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Title.Click
+    Private Sub Title_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Title.Click
 
     End Sub
 

@@ -96,7 +96,7 @@ Partial Public Class Form1
         ToolStripTextBox1.Text = ""
     End Sub
 
-    Private Sub ToolStripButton3_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Printbtn.MouseHover
+    Private Sub Printbtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Printbtn.MouseHover
 
     End Sub
 
@@ -284,7 +284,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PrintFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click, Printbtn.Click
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click, Printbtn.Click
         ' Printing starts only when the dialog returns OK. Cancel leaves the document
         ' untouched.
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -300,7 +300,7 @@ Partial Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub ToolStripButton3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         ' zoom to original size
         ZoomToOriginalSize(Richtextboxprintctrl1, ToolStripLabel1)
     End Sub
@@ -416,19 +416,19 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub RichTextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Richtextboxprintctrl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub RichTextBox1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Richtextboxprintctrl1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
     End Sub
 
-    Private Sub RichTextBox1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Richtextboxprintctrl1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         ToolStripLabel1.Text = Richtextboxprintctrl1.ZoomFactor
     End Sub
 
-    Private Sub RichTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Richtextboxprintctrl1.TextChanged
+    Private Sub Richtextboxprintctrl1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Richtextboxprintctrl1.TextChanged
 
     End Sub
 
@@ -446,7 +446,7 @@ Partial Public Class Form1
         box.DeselectAll()
     End Sub
 
-    Private Sub AuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentInfoToolStripMenuItem.Click
+    Private Sub DocumentInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentInfoToolStripMenuItem.Click
         About.ShowDialog()
     End Sub
 
