@@ -388,10 +388,10 @@ Partial Public Class Form1
 
     Private Sub Highlight(ByVal box As RichTextBoxPrintCtrl, ByVal search As String)
         Dim intIndex As Integer
-        Dim intStart As Integer
+        Dim intTextEnd As Integer
         Dim intEnd As Integer
 
-        intStart = box.TextLength
+        intTextEnd = box.TextLength
 
         'loop throug the rich text box looking for all the serach words
         intEnd = box.Text.LastIndexOf(search, StringComparison.CurrentCultureIgnoreCase)
@@ -402,7 +402,7 @@ Partial Public Class Form1
         While intIndex <= intEnd
             ' Find selects the next match at or after intIndex, so the following line colours
             ' only that match.
-            box.Find(search, intIndex, intStart, RichTextBoxFinds.None)
+            box.Find(search, intIndex, intTextEnd, RichTextBoxFinds.None)
 
             box.SelectionBackColor = Color.YellowGreen
 
