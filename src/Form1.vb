@@ -313,9 +313,6 @@ Partial Public Class Form1
         pd = New PersonalData()
         pd = ProjectSerializer.Deserialize(sFilePath)
 
-        pd = New PersonalData()
-        pd = ProjectSerializer.Deserialize(sFilePath)
-
         About.Title.Text = pd.FirstName
         About.author.Text = pd.LastName
         About.year.Text = pd.Apartment
@@ -351,13 +348,11 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Panel4.Hide()
 
-        Dim file As String             ' Saved file name.
         ' Dir returns an empty string when reg.txt is missing from the user's application data
         ' folder, so that file marks the first run. Saving the box creates it, and from then on
         ' registration is skipped. Both it and the keys are the user's, so no rights are needed.
         Dim mark As String = Path.Combine(Application.UserAppDataPath, "reg.txt")
-        file = Dir(mark)
-        If (Not (file = "")) Then
+        If (Not (Dir(mark) = "")) Then
 
         Else
             Richtextboxprintctrl1.SaveFile(mark)

@@ -11,7 +11,6 @@ Public Class URLopen
             Else
                 My.Computer.Network.DownloadFile(TextBox1.Text, "tmpdownload.wrf")
             End If
-            pd = New PersonalData()
             pd = ProjectSerializer.Deserialize("tmpdownload.wrf")
             Form1.pd = pd
             About.Title.Text = pd.FirstName
