@@ -1,5 +1,6 @@
 ''' <summary>
-''' The details and the document of a .wrf file; DESIGN.md's table says where each field is shown.
+''' The details and the document of a .wrf file. The field names are the file's XML element names;
+''' Form1.OpenFromPath and WC.Button2_Click show which detail each field holds.
 ''' </summary>
 Public Class PersonalData
     Public FirstName As String
