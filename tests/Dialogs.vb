@@ -1,5 +1,5 @@
 ''' <summary>
-''' Answers the windows that a job opens: a modal one blocks the test's thread, so a timer does it.
+''' Answers the windows that a test opens: a modal one blocks the test's thread, so a timer does it.
 ''' </summary>
 Module Dialogs
 

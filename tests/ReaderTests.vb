@@ -4,7 +4,7 @@ Imports Wake.My
 <Assembly: Apartment(Threading.ApartmentState.STA)>
 
 ''' <summary>
-''' The reader's jobs through Form1 and the forms it joins, as the program starts them.
+''' Start, open, zoom, highlight, the clipboard and printing, through Form1 as the program starts it.
 ''' </summary>
 <TestFixture>
 Public Class ReaderTests
